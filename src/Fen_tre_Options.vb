@@ -26,9 +26,9 @@ Partial Public Class FenêtreOptions
 
     Sub MenuSupprimerDeLaListeClick(ByVal sender As Object, ByVal e As EventArgs)
 
-        ' Removing the item moves the selection to the next selected item, so the call repeats
-        ' until nothing is selected, removing every item picked in the multi-select list.
-        Dim IndexDeLaSelec As Integer = ListeDesExclusions.SelectedIndex
+        ' The last selected item goes first, so the other selected items keep their index (Mono
+        ' does not shift the selection); the call repeats until nothing is selected.
+        Dim IndexDeLaSelec As Integer = ListeDesExclusions.SelectedIndices.Cast(Of Integer).DefaultIfEmpty(-1).Max()
         If IndexDeLaSelec = -1 Then
             Exit Sub
         Else

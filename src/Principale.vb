@@ -9,7 +9,7 @@ Public Partial Class Principale
 	Private FOptions As New FenêtreOptions
 	
 	Private User As String = My.User.Name.Substring(My.User.Name.LastIndexOf("\") + 1)
-	Private AppDataPath As String = "C:\Documents and Settings\" & User & "\Application Data"
+	Private AppDataPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 	Private FullPath As String = AppDataPath & "\Welvonia\QuadaRio\Options.sav"
 	
 	Private Dates() As DateTime
@@ -130,11 +130,11 @@ Public Partial Class Principale
     End Sub
     
     Sub MenuRetirerDeLaListeClick(ByVal sender As Object, ByVal e As EventArgs)
-		Dim i As Integer = ListeDesFichiers.SelectedIndex
+		Dim i As Integer = ListeDesFichiers.SelectedIndices.Cast(Of Integer).DefaultIfEmpty(-1).Max()
 		If i = -1 Then Return
     	ListeDesFichiers.Items.RemoveAt(i)
     	' Calls itself until nothing is selected, so a multiple selection is removed one item at a
-    	' time.
+    	' time, the last first so that the others keep their index.
     	MenuRetirerDeLaListeClick(sender, e)
 	End Sub
     
@@ -166,7 +166,7 @@ Public Partial Class Principale
     End Sub
     
     Function Encode(ByVal chaîne As String, Index As Integer) As String
-    	Dim nivmax() As String = chaîne.Split(CChar("\"))
+    	Dim nivmax() As String = chaîne.Split(IO.Path.DirectorySeparatorChar)
     	' Segment count before encoding: "a\b.htm" gives 2. This count drives the priority.
     	Niveaux(Index) = nivmax.Length
 		If UTF8.Checked Then
@@ -239,7 +239,10 @@ End Function
     End Sub
     
     Sub MenuNouveauClick(ByVal sender As Object, ByVal e As EventArgs)
-    	
+    	ListeDesFichiers.Items.Clear()
+    	TexteDossierLocal.Text = ""
+    	TexteStatus.Text = ""
+    	TexteURL.Text = Options.DomaineParDéfaut
     End Sub
     
     Sub PrincipaleFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
