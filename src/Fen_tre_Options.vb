@@ -84,6 +84,8 @@ Partial Public Class FenêtreOptions
     End Sub
 
     Sub BoutonAjouterClick(ByVal sender As Object, ByVal e As EventArgs)
+        ' An empty entry would be found in every path and leave every file out.
+        If TextÀajouter.Text = "" Then Exit Sub
         ListeDesExclusions.Items.Add(TextÀajouter.Text)
         TextÀajouter.Text = ""
     End Sub

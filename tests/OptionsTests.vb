@@ -11,6 +11,7 @@ Public Class OptionsTests
 			.ListeDesExclusions = {"brouillon", "vieux.htm"}
 		End With
 		F.MenuQuitterClick(Nothing, EventArgs.Empty)
+		Assert.True(IO.File.Exists(CheminOptions))
 		
 		F = Ouvrir()
 		Assert.Equal("exemple.ca", Champ(F, "TexteURL").Text)
@@ -54,6 +55,8 @@ Public Class OptionsTests
 				Champ(Boîte, "DossierLocal").Text = "/tmp/site"
 				Champ(Boîte, "BoutonRadialÉcraser").Checked = True
 				Champ(Boîte, "TextÀajouter").Text = "brouillon"
+				Boîte.BoutonAjouterClick(Nothing, EventArgs.Empty)
+				' La boîte est vide à présent : rien ne s'ajoute.
 				Boîte.BoutonAjouterClick(Nothing, EventArgs.Empty)
 				Dim Liste As ListBox = CType(Champ(Boîte, "ListeDesExclusions"), ListBox)
 				Liste.SetSelected(0, True)
