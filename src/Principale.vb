@@ -8,7 +8,6 @@ Public Partial Class Principale
 	Private Àpropos As New Apropos
 	Private FOptions As New FenêtreOptions
 	
-	Private User As String = My.User.Name.Substring(My.User.Name.LastIndexOf("\") + 1)
 	Private AppDataPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 	Private FullPath As String = AppDataPath & "\Welvonia\QuadaRio\Options.sav"
 	
