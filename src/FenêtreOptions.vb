@@ -99,7 +99,7 @@ Partial Public Class FenêtreOptions
     End Sub
 End Class
 
-Public Class OptionStore 'Déclaration d'une classe de type OptionStore = OptionStore
+Public Class OptionStore 'Déclaration de la classe OptionStore
 
     'Déclaration des variables
     Public DomaineParDéfaut As String
